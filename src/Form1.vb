@@ -1,0 +1,57 @@
+Public Class Form1
+
+    Public Function Dec2Bin(ByVal n As Long) As String
+        ' Digits are prepended lowest first, e.g. 6 gives "110"; zero skips the loop and returns
+        ' Nothing, shown as empty.
+        Do While n
+            If (n Mod 2) Then
+                Dec2Bin = "1" + Dec2Bin         ' + 는 문자열 연결
+            Else
+                Dec2Bin = "0" + Dec2Bin
+            End If
+            n = n \ 2                '\ =몫만 구함
+        Loop
+    End Function
+
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        End
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        chkHexa.Checked = True
+    End Sub
+
+    Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
+        If txtInput.Text = "" Then
+            MsgBox("숫자가 입력되지 않았습니다. 숫자를 입력하고 다시 눌러주세요.")
+            txtInput.Focus()
+            Exit Sub
+
+        End If
+        ' With neither box checked this falls through to hexadecimal.
+        If chkBinary.Checked = True Then
+            MsgBox(txtInput.Text + "의 2진수로 변환값은" + Dec2Bin(CInt(txtInput.Text())))
+            ' Only the binary branch clears the input.
+            txtInput.Text = ""
+        Else
+            MsgBox(txtInput.Text + "의 16진수로 변환값은" + Hex(CInt(txtInput.Text())))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Click runs after Checked toggles, so this reads the new state.
+    ''' </summary>
+    Private Sub chkBinary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBinary.Click
+        If chkBinary.Checked = True Then
+            chkHexa.Checked = False
+        End If
+
+    End Sub
+
+    Private Sub chkHexa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkHexa.Click
+        If chkHexa.Checked = True Then
+            chkBinary.Checked = False
+        End If
+    End Sub
+End Class
