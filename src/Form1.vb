@@ -1,16 +1,15 @@
 Public Class Form1
 
     Public Function Dec2Bin(ByVal n As Long) As String
-        ' Digits are prepended lowest first, e.g. 6 gives "110"; zero skips the loop and returns
-        ' Nothing, shown as empty.
-        Do While n
+        ' Digits are prepended lowest first, e.g. 6 gives "110"; the loop runs once for zero, giving "0".
+        Do
             If (n Mod 2) Then
                 Dec2Bin = "1" + Dec2Bin         ' + 는 문자열 연결
             Else
                 Dec2Bin = "0" + Dec2Bin
             End If
             n = n \ 2                '\ =몫만 구함
-        Loop
+        Loop While n
     End Function
 
 
