@@ -2,6 +2,8 @@ Public Class Form1
 
     Public Function Dec2Bin(ByVal n As Long) As String
         ' Digits are prepended lowest first, e.g. 6 gives "110"; the loop runs once for zero, giving "0".
+        ' A negative number gets a minus sign before its magnitude's digits, e.g. -6 gives "-110".
+        If n < 0 Then Return "-" + Dec2Bin(-n)
         Do
             If (n Mod 2) Then
                 Dec2Bin = "1" + Dec2Bin         ' + 는 문자열 연결
@@ -28,13 +30,21 @@ Public Class Form1
             Exit Sub
 
         End If
+        Dim number As Integer
+        Try
+            number = CInt(txtInput.Text())
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            MsgBox("올바른 정수가 아닙니다. -2147483648부터 2147483647까지의 정수를 입력하고 다시 눌러주세요.")
+            txtInput.Focus()
+            Exit Sub
+        End Try
         ' With neither box checked this falls through to hexadecimal.
         If chkBinary.Checked = True Then
-            MsgBox(txtInput.Text + "의 2진수로 변환값은" + Dec2Bin(CInt(txtInput.Text())))
+            MsgBox(txtInput.Text + "의 2진수로 변환값은" + Dec2Bin(number))
             ' Only the binary branch clears the input.
             txtInput.Text = ""
         Else
-            MsgBox(txtInput.Text + "의 16진수로 변환값은" + Hex(CInt(txtInput.Text())))
+            MsgBox(txtInput.Text + "의 16진수로 변환값은" + Hex(number))
         End If
     End Sub
 

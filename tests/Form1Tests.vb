@@ -66,9 +66,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyInputWarnsWithoutConverting()
+    Public Sub EmptyOrInvalidInputWarnsWithoutConverting()
         Using form = Shown()
             Assert.Equal({"숫자가 입력되지 않았습니다. 숫자를 입력하고 다시 눌러주세요."}, MessagesOf(form))
+            Find(Of TextBox)(form, "txtInput").Text = "abc"
+            Assert.Equal({"올바른 정수가 아닙니다. -2147483648부터 2147483647까지의 정수를 입력하고 다시 눌러주세요."}, MessagesOf(form))
         End Using
     End Sub
 
